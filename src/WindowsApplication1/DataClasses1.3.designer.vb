@@ -186,7 +186,7 @@ Public Class PKNP
 			If (String.Equals(Me._Date, value) = false) Then
 				Me.SendPropertyChanging
 				Me._Date = value
-				Me.SendPropertyChanged("[Date]")
+				Me.SendPropertyChanged("Date")
 			End If
 		End Set
 	End Property
