@@ -164,7 +164,7 @@ Namespace SqlServerStandIn
 		End Function
 
 		' T-SQL as LINQ to SQL writes it, turned into SQLite's.
-		Friend Shared Function Translate(ByVal sql As String) As String
+		Private Shared Function Translate(ByVal sql As String) As String
 			sql = sql.Replace("[dbo].", "")
 			sql = Regex.Replace(sql, "SELECT CONVERT\(\w+,\s*SCOPE_IDENTITY\(\)\) AS \[value\]", ";SELECT last_insert_rowid() AS [value]")
 			sql = Regex.Replace(sql, "\bint IDENTITY\(1,\s*1\)", "INTEGER", RegexOptions.IgnoreCase)
