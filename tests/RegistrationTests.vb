@@ -56,7 +56,7 @@ Public Class RegistrationTests
 	End Sub
 
 	<Fact>
-	Public Sub DefaultContextUsesTheEpGovSetting()
+	Public Sub DefaultContextUsesTheEpGovSettingAndNoSettingHoldsAPassword()
 		Dim settings As Object = GetType(DataClasses1DataContext).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing)
 		Dim setting As String = CStr(settings.GetType().GetProperty("EP_GOVConnectionString3").GetValue(settings))
 
@@ -64,6 +64,9 @@ Public Class RegistrationTests
 			Assert.Equal(setting, db.Connection.ConnectionString)
 			Assert.Contains("Initial Catalog=EP_GOV", setting)
 		End Using
+		For Each connection In settings.GetType().GetProperties().Where(Function(p) p.Name.Contains("ConnectionString"))
+			Assert.DoesNotContain("Password", CStr(connection.GetValue(settings)), StringComparison.OrdinalIgnoreCase)
+		Next
 	End Sub
 
 	<Fact>

@@ -47,8 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example;Initial Catalog=xLornezo50DevBodega;Persist Security Info=T"& _ 
-            "rue;User ID=sa;Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example;Initial Catalog=xLornezo50DevBodega;Integrated Security=True")>  _
         Public ReadOnly Property xLornezo50DevBodegaConnectionString() As String
             Get
                 Return CType(Me("xLornezo50DevBodegaConnectionString"),String)
