@@ -40,7 +40,7 @@ Namespace WindowsApplication1
 			Set
 				If ((Me._ID_State = value)  _
 							= false) Then
-					If Me._Employe.HasLoadedOrAssignedValue Then
+					If (Me._Employe.HasLoadedOrAssignedValue OrElse Me._Employe1.HasLoadedOrAssignedValue) Then
 						Throw New ForeignKeyReferenceAlreadyHasValueException
 					End If
 					Me.SendPropertyChanging
