@@ -5,7 +5,6 @@ Option Explicit On
 Namespace WindowsApplication1
 <System.Data.Linq.Mapping.TableAttribute(Name:="dbo.OSSZ")>  _
 Public Class OSSZ
-	Inherits Object
 	Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
 	
 	Private _ID_OSSZ As Integer
@@ -89,7 +88,6 @@ End Class
 
 <System.Data.Linq.Mapping.TableAttribute(Name:="dbo.PKNP")>  _
 Public Class PKNP
-	Inherits Object
 	Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
 	
 	Private _ID_PKNP As Integer
@@ -411,7 +409,6 @@ End Class
 
 <System.Data.Linq.Mapping.TableAttribute(Name:="dbo.PKNPType")>  _
 Public Class PKNPType
-	Inherits Object
 	Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
 	
 	Private _ID_PKNPType As Integer
@@ -495,7 +492,6 @@ End Class
 
 <System.Data.Linq.Mapping.TableAttribute(Name:="dbo.Sex")>  _
 Public Class Sex
-	Inherits Object
 	Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
 	
 	Private _ID_Sex As Char
